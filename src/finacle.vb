@@ -30,6 +30,14 @@ Public Class finacle
         End
     End Sub
 
+    ''' <summary>
+    ''' The login form stays hidden while this window is open, so closing it ends the program as
+    ''' Exit does.
+    ''' </summary>
+    Private Sub finacle_FormClosed(ByVal sender As System.Object, ByVal e As FormClosedEventArgs) Handles MyBase.FormClosed
+        End
+    End Sub
+
     Private Sub EditToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EditToolStripMenuItem.Click
         ' Each screen is opened through its VB default instance and shown modeless. Clicking the
         ' same item twice reuses the open window instead of making a second one. Once that window
