@@ -13,7 +13,7 @@ Partial Class about_help
         Me.Label1.Size = New System.Drawing.Size(39, 13)
         Me.Label1.TabIndex = 0
         Me.Label1.Text = "Label1"
-        Me.btnOK.Location = New System.Drawing.Point(213, 95)
+        Me.btnOK.Location = New System.Drawing.Point(333, 95)
         Me.btnOK.Name = "btnOK"
         Me.btnOK.Size = New System.Drawing.Size(75, 23)
         Me.btnOK.TabIndex = 1
@@ -21,7 +21,7 @@ Partial Class about_help
         Me.btnOK.UseVisualStyleBackColor = True
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(300, 130)
+        Me.ClientSize = New System.Drawing.Size(420, 130)
         Me.Controls.Add(Me.btnOK)
         Me.Controls.Add(Me.Label1)
         Me.Name = "about_help"

@@ -39,6 +39,7 @@ Partial Class cheque_issue
         Me.btnIssue.Text = "Issue"
         Me.btnIssue.UseVisualStyleBackColor = True
         Me.dgvCheques.AllowUserToAddRows = False
+        Me.dgvCheques.AllowUserToDeleteRows = False
         Me.dgvCheques.Location = New System.Drawing.Point(12, 102)
         Me.dgvCheques.Name = "dgvCheques"
         Me.dgvCheques.ReadOnly = True
