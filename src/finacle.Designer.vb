@@ -32,7 +32,7 @@ Partial Class finacle
         Me.TransactionToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.VoucherToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.NewAccountToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ReceptToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ReceiptToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ReportToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.LedgerToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.CashFlowStatementToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -42,10 +42,10 @@ Partial Class finacle
         Me.DepositToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.WithdrawToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ReportToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.InterestReportToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ListOfDepositorToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.LoanToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.TransactionsToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.LoanEssueToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.LoanIssueToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ReportToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem()
         Me.DuesOnLoanToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.NameListDetailToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -53,9 +53,9 @@ Partial Class finacle
         Me.ChequeBookIssueToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.DataBackupToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ChangeUserPasswordToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.HelpToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.LogoutToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
-        Me.HelpToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.AboutToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.AboutFinacleBankingSoftwareToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.BackgroundWorker1 = New System.ComponentModel.BackgroundWorker()
         Me.Label1 = New System.Windows.Forms.Label()
@@ -113,7 +113,7 @@ Partial Class finacle
         '
         'TransactionToolStripMenuItem
         '
-        Me.TransactionToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.VoucherToolStripMenuItem, Me.NewAccountToolStripMenuItem, Me.ReceptToolStripMenuItem})
+        Me.TransactionToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.VoucherToolStripMenuItem, Me.NewAccountToolStripMenuItem, Me.ReceiptToolStripMenuItem})
         Me.TransactionToolStripMenuItem.Image = My.Resources.Resources.transaction
         Me.TransactionToolStripMenuItem.Name = "TransactionToolStripMenuItem"
         Me.TransactionToolStripMenuItem.Size = New System.Drawing.Size(180, 30)
@@ -133,12 +133,12 @@ Partial Class finacle
         Me.NewAccountToolStripMenuItem.Size = New System.Drawing.Size(284, 30)
         Me.NewAccountToolStripMenuItem.Text = "New Account"
         '
-        'ReceptToolStripMenuItem
+        'ReceiptToolStripMenuItem
         '
-        Me.ReceptToolStripMenuItem.Image = CType(resources.GetObject("ReceptToolStripMenuItem.Image"), System.Drawing.Image)
-        Me.ReceptToolStripMenuItem.Name = "ReceptToolStripMenuItem"
-        Me.ReceptToolStripMenuItem.Size = New System.Drawing.Size(284, 30)
-        Me.ReceptToolStripMenuItem.Text = "Income/Expenses Receipt"
+        Me.ReceiptToolStripMenuItem.Image = CType(resources.GetObject("ReceiptToolStripMenuItem.Image"), System.Drawing.Image)
+        Me.ReceiptToolStripMenuItem.Name = "ReceiptToolStripMenuItem"
+        Me.ReceiptToolStripMenuItem.Size = New System.Drawing.Size(284, 30)
+        Me.ReceiptToolStripMenuItem.Text = "Income/Expenses Receipt"
         '
         'ReportToolStripMenuItem
         '
@@ -200,18 +200,18 @@ Partial Class finacle
         '
         'ReportToolStripMenuItem1
         '
-        Me.ReportToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.InterestReportToolStripMenuItem})
+        Me.ReportToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ListOfDepositorToolStripMenuItem})
         Me.ReportToolStripMenuItem1.Image = My.Resources.Resources.report
         Me.ReportToolStripMenuItem1.Name = "ReportToolStripMenuItem1"
         Me.ReportToolStripMenuItem1.Size = New System.Drawing.Size(180, 30)
         Me.ReportToolStripMenuItem1.Text = "Report"
         '
-        'InterestReportToolStripMenuItem
+        'ListOfDepositorToolStripMenuItem
         '
-        Me.InterestReportToolStripMenuItem.Image = My.Resources.Resources.right
-        Me.InterestReportToolStripMenuItem.Name = "InterestReportToolStripMenuItem"
-        Me.InterestReportToolStripMenuItem.Size = New System.Drawing.Size(216, 30)
-        Me.InterestReportToolStripMenuItem.Text = "List of Depositor"
+        Me.ListOfDepositorToolStripMenuItem.Image = My.Resources.Resources.right
+        Me.ListOfDepositorToolStripMenuItem.Name = "ListOfDepositorToolStripMenuItem"
+        Me.ListOfDepositorToolStripMenuItem.Size = New System.Drawing.Size(216, 30)
+        Me.ListOfDepositorToolStripMenuItem.Text = "List of Depositor"
         '
         'LoanToolStripMenuItem
         '
@@ -222,18 +222,18 @@ Partial Class finacle
         '
         'TransactionsToolStripMenuItem1
         '
-        Me.TransactionsToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.LoanEssueToolStripMenuItem})
+        Me.TransactionsToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.LoanIssueToolStripMenuItem})
         Me.TransactionsToolStripMenuItem1.Image = My.Resources.Resources.transaction
         Me.TransactionsToolStripMenuItem1.Name = "TransactionsToolStripMenuItem1"
         Me.TransactionsToolStripMenuItem1.Size = New System.Drawing.Size(180, 30)
         Me.TransactionsToolStripMenuItem1.Text = "Transactions"
         '
-        'LoanEssueToolStripMenuItem
+        'LoanIssueToolStripMenuItem
         '
-        Me.LoanEssueToolStripMenuItem.Image = My.Resources.Resources.right
-        Me.LoanEssueToolStripMenuItem.Name = "LoanEssueToolStripMenuItem"
-        Me.LoanEssueToolStripMenuItem.Size = New System.Drawing.Size(167, 30)
-        Me.LoanEssueToolStripMenuItem.Text = "Loan Issue"
+        Me.LoanIssueToolStripMenuItem.Image = My.Resources.Resources.right
+        Me.LoanIssueToolStripMenuItem.Name = "LoanIssueToolStripMenuItem"
+        Me.LoanIssueToolStripMenuItem.Size = New System.Drawing.Size(167, 30)
+        Me.LoanIssueToolStripMenuItem.Text = "Loan Issue"
         '
         'ReportToolStripMenuItem2
         '
@@ -285,30 +285,30 @@ Partial Class finacle
         Me.ChangeUserPasswordToolStripMenuItem.Size = New System.Drawing.Size(264, 30)
         Me.ChangeUserPasswordToolStripMenuItem.Text = "Change User Password"
         '
-        'HelpToolStripMenuItem
+        'LogoutToolStripMenuItem
         '
-        Me.HelpToolStripMenuItem.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
-        Me.HelpToolStripMenuItem.Name = "HelpToolStripMenuItem"
-        Me.HelpToolStripMenuItem.Size = New System.Drawing.Size(81, 29)
-        Me.HelpToolStripMenuItem.Text = "Logout"
+        Me.LogoutToolStripMenuItem.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
+        Me.LogoutToolStripMenuItem.Name = "LogoutToolStripMenuItem"
+        Me.LogoutToolStripMenuItem.Size = New System.Drawing.Size(81, 29)
+        Me.LogoutToolStripMenuItem.Text = "Logout"
         '
         'MenuStrip1
         '
         Me.MenuStrip1.BackColor = System.Drawing.SystemColors.ActiveCaption
         Me.MenuStrip1.Font = New System.Drawing.Font("Segoe UI", 13.0!)
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CompanyToolStripMenuItem, Me.AccountToolStripMenuItem, Me.DepositToolStripMenuItem, Me.LoanToolStripMenuItem, Me.SettingsToolStripMenuItem, Me.HelpToolStripMenuItem, Me.HelpToolStripMenuItem1})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CompanyToolStripMenuItem, Me.AccountToolStripMenuItem, Me.DepositToolStripMenuItem, Me.LoanToolStripMenuItem, Me.SettingsToolStripMenuItem, Me.LogoutToolStripMenuItem, Me.AboutToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(1184, 33)
         Me.MenuStrip1.TabIndex = 0
         Me.MenuStrip1.Text = "MenuStrip1"
         '
-        'HelpToolStripMenuItem1
+        'AboutToolStripMenuItem
         '
-        Me.HelpToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AboutFinacleBankingSoftwareToolStripMenuItem})
-        Me.HelpToolStripMenuItem1.Name = "HelpToolStripMenuItem1"
-        Me.HelpToolStripMenuItem1.Size = New System.Drawing.Size(74, 29)
-        Me.HelpToolStripMenuItem1.Text = "About"
+        Me.AboutToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AboutFinacleBankingSoftwareToolStripMenuItem})
+        Me.AboutToolStripMenuItem.Name = "AboutToolStripMenuItem"
+        Me.AboutToolStripMenuItem.Size = New System.Drawing.Size(74, 29)
+        Me.AboutToolStripMenuItem.Text = "About"
         '
         'AboutFinacleBankingSoftwareToolStripMenuItem
         '
@@ -379,7 +379,7 @@ Partial Class finacle
     Friend WithEvents TransactionToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents VoucherToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents NewAccountToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ReceptToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ReceiptToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ReportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents LedgerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CashFlowStatementToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
@@ -389,21 +389,21 @@ Partial Class finacle
     Friend WithEvents DepositToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents WithdrawToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ReportToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents InterestReportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ListOfDepositorToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents LoanToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents TransactionsToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents LoanEssueToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LoanIssueToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ReportToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents DuesOnLoanToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents NameListDetailToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SettingsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ChequeBookIssueToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents HelpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LogoutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
     Friend WithEvents BackgroundWorker1 As System.ComponentModel.BackgroundWorker
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents Label3 As System.Windows.Forms.Label
-    Friend WithEvents HelpToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AboutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents DataBackupToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ChangeUserPasswordToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AboutFinacleBankingSoftwareToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

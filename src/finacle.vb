@@ -57,7 +57,7 @@ Public Class finacle
         acount_open.Show()
     End Sub
 
-    Private Sub ReceptToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReceptToolStripMenuItem.Click
+    Private Sub ReceptToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReceiptToolStripMenuItem.Click
         ac_inex_rec.Show()
     End Sub
 
@@ -81,7 +81,7 @@ Public Class finacle
         cs_flo_stmnt.Show()
     End Sub
 
-    Private Sub InterestReportToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InterestReportToolStripMenuItem.Click
+    Private Sub InterestReportToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListOfDepositorToolStripMenuItem.Click
         depositor_list.Show()
     End Sub
 
@@ -93,7 +93,7 @@ Public Class finacle
         withdraw.Show()
     End Sub
 
-    Private Sub LoanEssueToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LoanEssueToolStripMenuItem.Click
+    Private Sub LoanEssueToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LoanIssueToolStripMenuItem.Click
         loan_issue.Show()
     End Sub
 
@@ -113,7 +113,7 @@ Public Class finacle
     ''' Logout shows the login screen and hides this form instead of closing it. This instance and
     ''' its state stay in memory while logged out.
     ''' </summary>
-    Private Sub HelpToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpToolStripMenuItem.Click
+    Private Sub HelpToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LogoutToolStripMenuItem.Click
         Login.Show()
         Me.Hide()
     End Sub

@@ -19,7 +19,7 @@ Public Class AccountTests
     <Fact>
     Sub ReceiptPutsIncomeInCrAndExpenseInDr()
         LogIn()
-        Forms.finacle.ReceptToolStripMenuItem.PerformClick()
+        Forms.finacle.ReceiptToolStripMenuItem.PerformClick()
         Forms.ac_inex_rec.cboHead.Text = "Fees"
         Forms.ac_inex_rec.txtAmount.Text = "50"
         Assert.Equal("Receipt no. 1 saved", Answer(AddressOf Forms.ac_inex_rec.btnSave.PerformClick))

@@ -68,7 +68,7 @@ Public Class CompanyTests
         Assert.Equal("admin", Table("users").Rows.Find("admin")("password"))
         Forms.change_password.txtConfirm.Text = "secret"
         Assert.Equal("Password changed", Answer(AddressOf Forms.change_password.btnChange.PerformClick))
-        Forms.finacle.HelpToolStripMenuItem.PerformClick()
+        Forms.finacle.LogoutToolStripMenuItem.PerformClick()
         Forms.Login.txtPassword.Text = "admin"
         Assert.Equal("Invalid user name or password", Answer(AddressOf Forms.Login.btnLogin.PerformClick))
         Forms.Login.txtPassword.Text = "secret"

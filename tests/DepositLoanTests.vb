@@ -28,7 +28,7 @@ Public Class DepositLoanTests
         Forms.withdraw.txtAcNo.Text = "1001"
         Forms.withdraw.txtAmount.Text = "200"
         Assert.Equal("Withdrawn. Balance: 300", Answer(AddressOf Forms.withdraw.btnWithdraw.PerformClick))
-        Forms.finacle.InterestReportToolStripMenuItem.PerformClick()
+        Forms.finacle.ListOfDepositorToolStripMenuItem.PerformClick()
         Dim row As DataGridViewRow = Forms.depositor_list.dgvDepositors.Rows(0)
         Assert.Equal({1001, "Asha", "Pune", 300D}, {row.Cells("ac_no").Value, row.Cells("name").Value, row.Cells("address").Value, row.Cells("balance").Value})
     End Sub
@@ -36,7 +36,7 @@ Public Class DepositLoanTests
     <Fact>
     Sub LoanIssueWritesTheLoanThatTheNameListShows()
         OpenAccount()
-        Forms.finacle.LoanEssueToolStripMenuItem.PerformClick()
+        Forms.finacle.LoanIssueToolStripMenuItem.PerformClick()
         Forms.loan_issue.txtAcNo.Text = "1001"
         Forms.loan_issue.txtAmount.Text = "1000"
         Forms.loan_issue.txtRate.Text = "12"

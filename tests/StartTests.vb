@@ -5,7 +5,7 @@ Public Class StartTests
         LogIn()
         Assert.True(Forms.finacle.Visible)
         Assert.False(Forms.Login.Visible)
-        Forms.finacle.HelpToolStripMenuItem.PerformClick()
+        Forms.finacle.LogoutToolStripMenuItem.PerformClick()
         Forms.Login.txtPassword.Text = "wrong"
         Assert.Equal("Invalid user name or password", Answer(AddressOf Forms.Login.btnLogin.PerformClick))
         Assert.True(Forms.Login.Visible)
